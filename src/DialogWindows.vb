@@ -8,15 +8,15 @@ Public Class DialogWindows
     ''' Used in the header, the dialog text, the cancel prompt, the Launch checkbox and the name of
     ''' the shortcut that Finish launches.
     ''' </summary>
-    Dim CodeVersion As String
+    Dim CodeVersion As String = "RESRAD-OFFSITE 3.1"
     ''' <summary>
     ''' Inserted as text into the welcome screen before "of available space".
     ''' </summary>
-    Dim CodeSize As String
+    Dim CodeSize As String = "200 MB"
     ''' <summary>
     ''' Shown as the whole body text of screen 1.
     ''' </summary>
-    Dim CodeChanges As String
+    Dim CodeChanges As String = "The changes in this version are described in the User's Guide (UsersGuide.pdf), which this wizard installs in the program folder."
 
     ''' <summary>
     ''' Screen index 0 to 5: welcome, changes, program folder, DCF folder, summary, finish.
@@ -55,35 +55,36 @@ Public Class DialogWindows
     ''' Timestamps applied with SetLastWriteTime. Installed files carry these times, not the time of
     ''' the install.
     ''' </summary>
-    Dim AreaFactorsData As DateTime
-    Dim IconData As DateTime
-    Dim VBData As DateTime
-    Dim CoRegRoData As DateTime
-    Dim GRPHCNV5Data As DateTime
-    Dim GRPHCNVPData As DateTime
-    Dim LHSROData As DateTime
-    Dim ResOCalcData As DateTime
-    Dim WRESPLOTData As DateTime
-    Dim ResOHelpData As DateTime
-    Dim PathchkData As DateTime
-    Dim NewICRP38Data As DateTime
-    Dim GWFlowLineData As DateTime
-    Dim mapGuideROData As DateTime
-    Dim NUREGCR7127Data As DateTime
-    Dim ReleaseOptionsData As DateTime
-    Dim UsersGuideData As DateTime
-    Dim UsersManualData As DateTime
-    Dim TCTST195Data As DateTime
-    Dim GraphicData As DateTime
-    Dim NucDistData As DateTime
-    Dim VARIABOFData As DateTime
-    Dim resocalcpifData As DateTime
-    Dim LINEDRAWData As DateTime
-    Dim DCFHelpData As DateTime
-    Dim DatabaseData As DateTime
-    Dim RESDCFData As DateTime
-    Dim HypotheticalJPGData As DateTime
-    Dim QADeterministicData As DateTime
+    Const ReleaseTime As DateTime = #8/1/2026#
+    Dim AreaFactorsData As DateTime = ReleaseTime
+    Dim IconData As DateTime = ReleaseTime
+    Dim VBData As DateTime = ReleaseTime
+    Dim CoRegRoData As DateTime = ReleaseTime
+    Dim GRPHCNV5Data As DateTime = ReleaseTime
+    Dim GRPHCNVPData As DateTime = ReleaseTime
+    Dim LHSROData As DateTime = ReleaseTime
+    Dim ResOCalcData As DateTime = ReleaseTime
+    Dim WRESPLOTData As DateTime = ReleaseTime
+    Dim ResOHelpData As DateTime = ReleaseTime
+    Dim PathchkData As DateTime = ReleaseTime
+    Dim NewICRP38Data As DateTime = ReleaseTime
+    Dim GWFlowLineData As DateTime = ReleaseTime
+    Dim mapGuideROData As DateTime = ReleaseTime
+    Dim NUREGCR7127Data As DateTime = ReleaseTime
+    Dim ReleaseOptionsData As DateTime = ReleaseTime
+    Dim UsersGuideData As DateTime = ReleaseTime
+    Dim UsersManualData As DateTime = ReleaseTime
+    Dim TCTST195Data As DateTime = ReleaseTime
+    Dim GraphicData As DateTime = ReleaseTime
+    Dim NucDistData As DateTime = ReleaseTime
+    Dim VARIABOFData As DateTime = ReleaseTime
+    Dim resocalcpifData As DateTime = ReleaseTime
+    Dim LINEDRAWData As DateTime = ReleaseTime
+    Dim DCFHelpData As DateTime = ReleaseTime
+    Dim DatabaseData As DateTime = ReleaseTime
+    Dim RESDCFData As DateTime = ReleaseTime
+    Dim HypotheticalJPGData As DateTime = ReleaseTime
+    Dim QADeterministicData As DateTime = ReleaseTime
 
     ''' <summary>
     ''' Handles Next. Screens 2 and 3 validate and store the typed folder, screen 4 installs, and
