@@ -1736,7 +1736,7 @@ Public Class DialogWindows
             End If
             ProgressBar.PerformStep()
 
-            If System.IO.File.Exists(FileWriter + "\Dao2535.dll") = False Then
+            If System.IO.File.Exists(FileWriter + "\Dao2535.tlb") = False Then
                 My.Computer.FileSystem.WriteAllBytes(FileWriter + "\Dao2535.tlb", My.Resources.Dao2535, False)
             End If
             ProgressBar.PerformStep()
@@ -1806,7 +1806,7 @@ Public Class DialogWindows
             End If
             ProgressBar.PerformStep()
 
-            If System.IO.File.Exists(FileWriter + "\msjter.dll") = False Then
+            If System.IO.File.Exists(FileWriter + "\msjter35.dll") = False Then
                 My.Computer.FileSystem.WriteAllBytes(FileWriter + "\msjter35.dll", My.Resources.msjter35, False)
             End If
             ProgressBar.PerformStep()

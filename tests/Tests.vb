@@ -96,6 +96,9 @@ Module Tests
     End Sub
 
     Public Sub InstallWritesEveryFileAndEndsOnTheFinishScreen()
+        For Each present In {"\Dao2535.tlb", "\msjter35.dll", "\MSVBVM60.dll"}
+            File.WriteAllText(present, "present")
+        Next
         Dim wizard = Open()
         Click(wizard, "buttNext", "buttNext", "buttNext", "buttNext", "buttNext")
         Expect(0, Messages.Count)
@@ -112,6 +115,7 @@ Module Tests
             Dim name = written.Split({" "c}, 2)
             Expect(True, File.ReadAllBytes(name(1)).SequenceEqual(CType(resources.GetObject(name(0)), Byte())))
         Next
+        Expect("present present present", String.Join(" ", {"\Dao2535.tlb", "\msjter35.dll", "\MSVBVM60.dll"}.Select(AddressOf File.ReadAllText)))
         Expect(False, File.Exists(ProgramFolder & "\TCTST195.dll") Or File.Exists(ProgramFolder & "\Pathchk.dll"))
         Expect(#8/1/2026#, File.GetLastWriteTime(ProgramFolder & "\TCTST195.RRB"))
         Expect("""User=C:\RESRAD_Family\OFFSITE\3.1\Userfiles""" & vbCrLf & """DCF=C:\RESRAD_Family\DCF\2.6\Master_dcf_2k.mdb""" & vbCrLf &
