@@ -374,9 +374,8 @@ Public Class DialogWindows
         ' Starting at My Computer lets the user reach every drive.
         ExePath.RootFolder = System.Environment.SpecialFolder.MyComputer
         Results = ExePath.ShowDialog
-        ' The dialog result is not checked. This is a new dialog each click, so Cancel writes an
-        ' empty string into the box.
-        FileLocation.Text = ExePath.SelectedPath
+        ' Cancel leaves the box as it was.
+        If Results = DialogResult.OK Then FileLocation.Text = ExePath.SelectedPath
     End Sub
     ''' <summary>
     ''' Launch is available only while Restart is unchecked. The designer starts with Restart
@@ -615,7 +614,7 @@ Public Class DialogWindows
                 TargetFile = Environment.GetFolderPath(Environment.SpecialFolder.Fonts) & "\LINEDRAW.TTF"
 
                 ' Font's object name and font name may be different
-                gotKey = Registry.LocalMachine.OpenSubKey("Software", True).OpenSubKey("Microsoft", True).OpenSubKey("Windows NT", True).OpenSubKey("CurrentVersion", True).OpenSubKey("Fonts", True)
+                gotKey = Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows NT\CurrentVersion\Fonts", True)
 
                 fontCollection = New PrivateFontCollection()
                 Filename = GetFileName(TargetFile)
@@ -629,6 +628,7 @@ Public Class DialogWindows
                 ' The registry value name is the font's listed name. A bare file name as the data
                 ' is resolved against the Fonts folder.
                 gotKey.SetValue("MS LineDraw", "LINEDRAW.TTF")
+                gotKey.Close()
                 ' &HFFFF is the broadcast window handle, so every top-level window is told that
                 ' the font table changed.
                 Fonts.SendMessage(&HFFFF, Fonts.WM_FONTCHANGE, 0, 0)
@@ -1394,7 +1394,7 @@ Public Class DialogWindows
         My.Computer.FileSystem.WriteAllBytes(FirstFiles & "\Metfiles\VA_WASH_DULLES.str", My.Resources.VA_WASH_DULLES, False)
         ProgressBar.PerformStep()
 
-        My.Computer.FileSystem.WriteAllBytes(FirstFiles & "\Metfiles\VA_BURLINGTON.str", My.Resources.VT_BURLINGTON, False)
+        My.Computer.FileSystem.WriteAllBytes(FirstFiles & "\Metfiles\VT_BURLINGTON.str", My.Resources.VT_BURLINGTON, False)
         ProgressBar.PerformStep()
 
         My.Computer.FileSystem.WriteAllBytes(FirstFiles & "\Metfiles\WA_BELLINGHAM.str", My.Resources.WA_BELLINGHAM, False)
@@ -1479,12 +1479,14 @@ Public Class DialogWindows
     ''' program folder.
     ''' </summary>
     Private Sub ExtractSupport()
-        ' Any Master_dcf_2k.mdb already in the DCF folder is overwritten without a check. The
-        ' welcome text tells users to point this folder at a database shared with other codes.
+        ' A Master_dcf_2k.mdb already in the DCF folder is kept: the DCF screen tells users to
+        ' point this folder at a database shared with other codes.
         ProgressLabel.Text = "Extracting DCF Database"
         ' Send datbases and help files
-        My.Computer.FileSystem.WriteAllBytes(DCFFiles & "\Master_dcf_2k.mdb", My.Resources.Master_dcf_2k, False)
-        File.SetLastWriteTime(DCFFiles & "\Master_dcf_2k.mdb", DatabaseData)
+        If File.Exists(DCFFiles & "\Master_dcf_2k.mdb") = False Then
+            My.Computer.FileSystem.WriteAllBytes(DCFFiles & "\Master_dcf_2k.mdb", My.Resources.Master_dcf_2k, False)
+            File.SetLastWriteTime(DCFFiles & "\Master_dcf_2k.mdb", DatabaseData)
+        End If
         ProgressBar.PerformStep()
 
         ProgressLabel.Text = "Extracting Help Files"
@@ -1781,8 +1783,8 @@ Public Class DialogWindows
             End If
             ProgressBar.PerformStep()
 
-            If System.IO.File.Exists(FileWriter + "\MSDATGRB.ocx") = False Then
-                My.Computer.FileSystem.WriteAllBytes(FileWriter + "\MSDATGRB.ocx", My.Resources.MSDATGRD, False)
+            If System.IO.File.Exists(FileWriter + "\MSDATGRD.ocx") = False Then
+                My.Computer.FileSystem.WriteAllBytes(FileWriter + "\MSDATGRD.ocx", My.Resources.MSDATGRD, False)
             End If
             ProgressBar.PerformStep()
 

@@ -96,8 +96,9 @@ Module Tests
     End Sub
 
     Public Sub InstallWritesEveryFileAndEndsOnTheFinishScreen()
-        For Each present In {"\Dao2535.tlb", "\msjter35.dll", "\MSVBVM60.dll"}
-            File.WriteAllText(present, "present")
+        Dim present = {"\Dao2535.tlb", "\msjter35.dll", "\MSVBVM60.dll", DcfFolder & "\Master_dcf_2k.mdb"}
+        For Each name In present
+            File.WriteAllText(name, "present")
         Next
         Dim wizard = Open()
         Click(wizard, "buttNext", "buttNext", "buttNext", "buttNext", "buttNext")
@@ -111,11 +112,11 @@ Module Tests
         Dim resources As New Resources.ResourceManager("RESRAD_OFFSITE_3_1.Resources", GetType(DialogWindows).Assembly)
         For Each written In {"ResOwin " & ProgramFolder & "\ResOwin.exe", "TCTST195 " & ProgramFolder & "\TCTST195.RRB",
                              "Pathchk " & ProgramFolder & "\Pathchk.dat", "AL_BIRMINGHAM " & ProgramFolder & "\Metfiles\AL_BIRMINGHAM.str",
-                             "Master_dcf_2k " & DcfFolder & "\Master_dcf_2k.mdb", "asycfilt \ASYCFILT.dll", "LINEDRAW home/.fonts\LINEDRAW.TTF"}
+                             "RESDCF " & DcfFolder & "\RESDCF.exe", "MSDATGRD \MSDATGRD.ocx", "asycfilt \ASYCFILT.dll", "LINEDRAW home/.fonts\LINEDRAW.TTF"}
             Dim name = written.Split({" "c}, 2)
             Expect(True, File.ReadAllBytes(name(1)).SequenceEqual(CType(resources.GetObject(name(0)), Byte())))
         Next
-        Expect("present present present", String.Join(" ", {"\Dao2535.tlb", "\msjter35.dll", "\MSVBVM60.dll"}.Select(AddressOf File.ReadAllText)))
+        Expect("present present present present", String.Join(" ", present.Select(AddressOf File.ReadAllText)))
         Expect(False, File.Exists(ProgramFolder & "\TCTST195.dll") Or File.Exists(ProgramFolder & "\Pathchk.dll"))
         Expect(#8/1/2026#, File.GetLastWriteTime(ProgramFolder & "\TCTST195.RRB"))
         Expect("""User=C:\RESRAD_Family\OFFSITE\3.1\Userfiles""" & vbCrLf & """DCF=C:\RESRAD_Family\DCF\2.6\Master_dcf_2k.mdb""" & vbCrLf &
