@@ -90,7 +90,7 @@ Public Class DialogWindows
     ''' Handles Next. Screens 2 and 3 validate and store the typed folder, screen 4 installs, and
     ''' screen 5 finishes. Every path that does not return or End adds one to Screen and redraws.
     ''' </summary>
-    Private Sub buttGo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttNext.Click
+    Private Sub buttNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttNext.Click
         Dim InvalidPath As String
 
         ' If user on select destination directory screen,
@@ -176,7 +176,7 @@ Public Class DialogWindows
     ''' <summary>
     ''' End terminates at once. Nothing is undone, so folders or files already created stay on disk.
     ''' </summary>
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttCancel.Click
+    Private Sub buttCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttCancel.Click
         Dim DlgResult As DialogResult
         DlgResult = MessageBox.Show("This process will cancel the " & CodeVersion & " installation. Are you sure you would like to cancel?", CodeVersion, MessageBoxButtons.YesNo)
         If DlgResult = Windows.Forms.DialogResult.Yes Then
@@ -381,7 +381,7 @@ Public Class DialogWindows
     ''' Launch is available only while Restart is unchecked. The designer starts with Restart
     ''' checked and Launch disabled, which matches this rule.
     ''' </summary>
-    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbRestart.CheckedChanged
+    Private Sub cbRestart_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbRestart.CheckedChanged
         ' Used to disable checkbox if a restart is required
         If cbRestart.Checked = False Then
             cbLaunch.Enabled = True
