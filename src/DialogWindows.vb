@@ -366,16 +366,16 @@ Public Class DialogWindows
     End Sub
 
     Private Sub buttBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttBrowse.Click
-        Dim ExePath As FolderBrowserDialog = New FolderBrowserDialog
+        Dim FolderDialog As FolderBrowserDialog = New FolderBrowserDialog
         Dim Results As DialogResult
 
         ' Show file location dialog, place location in textbox for next use
-        ExePath.Description = "Select Destination Folder"
+        FolderDialog.Description = "Select Destination Folder"
         ' Starting at My Computer lets the user reach every drive.
-        ExePath.RootFolder = System.Environment.SpecialFolder.MyComputer
-        Results = ExePath.ShowDialog
+        FolderDialog.RootFolder = System.Environment.SpecialFolder.MyComputer
+        Results = FolderDialog.ShowDialog
         ' Cancel leaves the box as it was.
-        If Results = DialogResult.OK Then FileLocation.Text = ExePath.SelectedPath
+        If Results = DialogResult.OK Then FileLocation.Text = FolderDialog.SelectedPath
     End Sub
     ''' <summary>
     ''' Launch is available only while Restart is unchecked. The designer starts with Restart
@@ -478,27 +478,27 @@ Public Class DialogWindows
         ProgressBar.PerformStep()
 
         ' Set file paths to global variables
-        Dim MetPath2 As IO.DirectoryInfo = New IO.DirectoryInfo(FirstFiles & "\Metfiles")
+        Dim MetPath As IO.DirectoryInfo = New IO.DirectoryInfo(FirstFiles & "\Metfiles")
         ' These subfolders are created outside any Try. Userfiles and Metfiles must exist before
         ' ExtractText and WriteIcons write into them.
-        Dim UserPath2 As IO.DirectoryInfo = New IO.DirectoryInfo(FirstFiles & "\Userfiles")
-        Dim CommPath2 As IO.DirectoryInfo = New IO.DirectoryInfo(FirstFiles & "\QAfiles")
+        Dim UserPath As IO.DirectoryInfo = New IO.DirectoryInfo(FirstFiles & "\Userfiles")
+        Dim QAPath As IO.DirectoryInfo = New IO.DirectoryInfo(FirstFiles & "\QAfiles")
         ' Nested under QAfiles. CreateDirectory would create the parent as well, so the two checks
         ' do not depend on their order.
-        Dim QAOutputPath2 As IO.DirectoryInfo = New IO.DirectoryInfo(FirstFiles & "\QAfiles\QAoutputforComparison")
+        Dim QAOutputPath As IO.DirectoryInfo = New IO.DirectoryInfo(FirstFiles & "\QAfiles\QAoutputforComparison")
 
         ' Create directories if they do not already exist
 
-        If Not MetPath2.Exists Then
+        If Not MetPath.Exists Then
             IO.Directory.CreateDirectory(FirstFiles & "\Metfiles")
         End If
-        If Not UserPath2.Exists Then
+        If Not UserPath.Exists Then
             IO.Directory.CreateDirectory(FirstFiles & "\Userfiles")
         End If
-        If Not CommPath2.Exists Then
+        If Not QAPath.Exists Then
             IO.Directory.CreateDirectory(FirstFiles & "\QAfiles")
         End If
-        If Not QAOutputPath2.Exists Then
+        If Not QAOutputPath.Exists Then
             IO.Directory.CreateDirectory(FirstFiles & "\QAfiles\QAoutputforComparison")
         End If
 
@@ -1657,21 +1657,20 @@ Public Class DialogWindows
         DesktopShortcut.Save()
 
         ' Code to create start menu shorcuts
-        Dim ShellObj1 As New WshShell
         Dim WshShrtct As IWshShortcut
-        Dim strPathtoStartMenuPrograms As String
+        Dim strPathtoStartMenu As String
 
         ' "\Programs" is appended because CommonStartMenu is the root of the Start menu, not its
         ' Programs folder.
-        strPathtoStartMenuPrograms = System.Environment.GetFolderPath(System.Environment.SpecialFolder.CommonStartMenu)
+        strPathtoStartMenu = System.Environment.GetFolderPath(System.Environment.SpecialFolder.CommonStartMenu)
         ' It is ok if the folder already exists
-        Dim StartFolder1 As New IO.DirectoryInfo(strPathtoStartMenuPrograms & "\Programs\RESRAD for Windows")
-        If Not StartFolder1.Exists Then
-            IO.Directory.CreateDirectory(strPathtoStartMenuPrograms & "\Programs\RESRAD for Windows")
+        Dim StartFolder As New IO.DirectoryInfo(strPathtoStartMenu & "\Programs\RESRAD for Windows")
+        If Not StartFolder.Exists Then
+            IO.Directory.CreateDirectory(strPathtoStartMenu & "\Programs\RESRAD for Windows")
         End If
 
         ' An existing shortcut with this name is overwritten by Save.
-        WshShrtct = ShellObj.CreateShortcut(strPathtoStartMenuPrograms & "\Programs\RESRAD for Windows\RESRAD-OFFSITE 3.1.lnk")
+        WshShrtct = ShellObj.CreateShortcut(strPathtoStartMenu & "\Programs\RESRAD for Windows\RESRAD-OFFSITE 3.1.lnk")
         WshShrtct.TargetPath = FirstFiles & "\ResOwin.exe"
         WshShrtct.WorkingDirectory = FirstFiles
         WshShrtct.Save()
