@@ -1683,39 +1683,39 @@ Public Class DialogWindows
     ''' </summary>
     Private Sub ExtractSystemFiles()
         ProgressLabel.Text = "Extracting System Files"
-        Dim FileWriter As String
+        Dim SystemFolder As String
         ' Determine if needed to place system files
         ' It doesn't appear to harm the system to call on
         ' a file if it already exists
 
-        FileWriter = System.Environment.GetFolderPath(System.Environment.SpecialFolder.SystemX86)
+        SystemFolder = System.Environment.GetFolderPath(System.Environment.SpecialFolder.SystemX86)
 
         ' Each system file is written only when absent, so an existing copy, whatever its version,
         ' is never replaced. SystemX86 is System32 on 32-bit Windows and SysWOW64 on 64-bit
         ' Windows.
         Try
-            If System.IO.File.Exists(FileWriter + "\ASYCFILT.dll") = False Then
-                My.Computer.FileSystem.WriteAllBytes(FileWriter + "\ASYCFILT.dll", My.Resources.asycfilt, False)
+            If System.IO.File.Exists(SystemFolder + "\ASYCFILT.dll") = False Then
+                My.Computer.FileSystem.WriteAllBytes(SystemFolder + "\ASYCFILT.dll", My.Resources.asycfilt, False)
             End If
             ProgressBar.PerformStep()
 
-            If System.IO.File.Exists(FileWriter + "\Comcat.dll") = False Then
-                My.Computer.FileSystem.WriteAllBytes(FileWriter + "\Comcat.dll", My.Resources.comcat, False)
+            If System.IO.File.Exists(SystemFolder + "\Comcat.dll") = False Then
+                My.Computer.FileSystem.WriteAllBytes(SystemFolder + "\Comcat.dll", My.Resources.comcat, False)
             End If
             ProgressBar.PerformStep()
 
-            If System.IO.File.Exists(FileWriter + "\COMCT232.ocx") = False Then
-                My.Computer.FileSystem.WriteAllBytes(FileWriter + "\COMCT232.ocx", My.Resources.COMCT232, False)
+            If System.IO.File.Exists(SystemFolder + "\COMCT232.ocx") = False Then
+                My.Computer.FileSystem.WriteAllBytes(SystemFolder + "\COMCT232.ocx", My.Resources.COMCT232, False)
             End If
             ProgressBar.PerformStep()
 
-            If System.IO.File.Exists(FileWriter + "\COMCTL32.ocx") = False Then
-                My.Computer.FileSystem.WriteAllBytes(FileWriter + "\COMCTL32.ocx", My.Resources.COMCTL32, False)
+            If System.IO.File.Exists(SystemFolder + "\COMCTL32.ocx") = False Then
+                My.Computer.FileSystem.WriteAllBytes(SystemFolder + "\COMCTL32.ocx", My.Resources.COMCTL32, False)
             End If
             ProgressBar.PerformStep()
 
-            If System.IO.File.Exists(FileWriter + "\COMDLG32.ocx") = False Then
-                My.Computer.FileSystem.WriteAllBytes(FileWriter + "\COMDLG32.ocx", My.Resources.COMDLG32, False)
+            If System.IO.File.Exists(SystemFolder + "\COMDLG32.ocx") = False Then
+                My.Computer.FileSystem.WriteAllBytes(SystemFolder + "\COMDLG32.ocx", My.Resources.COMDLG32, False)
                 ' Shell starts regsvr32 silently and returns without waiting, so the install
                 ' continues without knowing whether registration succeeded.
                 Shell((System.Environment.GetFolderPath(System.Environment.SpecialFolder.System)) & "\regsvr32.exe COMDLG32.ocx", vbHide)
@@ -1727,209 +1727,209 @@ Public Class DialogWindows
                 Shell((System.Environment.GetFolderPath(System.Environment.SpecialFolder.System)) & "\regsvr32.exe " + System.Environment.GetFolderPath(System.Environment.SpecialFolder.SystemX86) & "COMDLG32.ocx", vbHide)
             End If
 
-            If System.IO.File.Exists(FileWriter + "\DAO350.dll") = False Then
-                My.Computer.FileSystem.WriteAllBytes(FileWriter + "\DAO350.dll", My.Resources.DAO350, False)
+            If System.IO.File.Exists(SystemFolder + "\DAO350.dll") = False Then
+                My.Computer.FileSystem.WriteAllBytes(SystemFolder + "\DAO350.dll", My.Resources.DAO350, False)
             End If
             ProgressBar.PerformStep()
 
-            If System.IO.File.Exists(FileWriter + "\DAO360.dll") = False Then
-                My.Computer.FileSystem.WriteAllBytes(FileWriter + "\DAO360.dll", My.Resources.DAO360, False)
+            If System.IO.File.Exists(SystemFolder + "\DAO360.dll") = False Then
+                My.Computer.FileSystem.WriteAllBytes(SystemFolder + "\DAO360.dll", My.Resources.DAO360, False)
             End If
             ProgressBar.PerformStep()
 
-            If System.IO.File.Exists(FileWriter + "\Dao2535.tlb") = False Then
-                My.Computer.FileSystem.WriteAllBytes(FileWriter + "\Dao2535.tlb", My.Resources.Dao2535, False)
+            If System.IO.File.Exists(SystemFolder + "\Dao2535.tlb") = False Then
+                My.Computer.FileSystem.WriteAllBytes(SystemFolder + "\Dao2535.tlb", My.Resources.Dao2535, False)
             End If
             ProgressBar.PerformStep()
 
-            If System.IO.File.Exists(FileWriter + "\DBGRID32.ocx") = False Then
-                My.Computer.FileSystem.WriteAllBytes(FileWriter + "\DBGRID32.ocx", My.Resources.DBGRID32, False)
+            If System.IO.File.Exists(SystemFolder + "\DBGRID32.ocx") = False Then
+                My.Computer.FileSystem.WriteAllBytes(SystemFolder + "\DBGRID32.ocx", My.Resources.DBGRID32, False)
             End If
             ProgressBar.PerformStep()
 
-            If System.IO.File.Exists(FileWriter + "\DBLIST32.ocx") = False Then
-                My.Computer.FileSystem.WriteAllBytes(FileWriter + "\DBLIST32.ocx", My.Resources.DBLIST32, False)
+            If System.IO.File.Exists(SystemFolder + "\DBLIST32.ocx") = False Then
+                My.Computer.FileSystem.WriteAllBytes(SystemFolder + "\DBLIST32.ocx", My.Resources.DBLIST32, False)
             End If
             ProgressBar.PerformStep()
 
-            If System.IO.File.Exists(FileWriter + "\expsrv.dll") = False Then
-                My.Computer.FileSystem.WriteAllBytes(FileWriter + "\expsrv.dll", My.Resources.expsrv, False)
+            If System.IO.File.Exists(SystemFolder + "\expsrv.dll") = False Then
+                My.Computer.FileSystem.WriteAllBytes(SystemFolder + "\expsrv.dll", My.Resources.expsrv, False)
             End If
             ProgressBar.PerformStep()
 
-            If System.IO.File.Exists(FileWriter + "\GRID32.ocx") = False Then
-                My.Computer.FileSystem.WriteAllBytes(FileWriter + "\GRID32.ocx", My.Resources.GRID32, False)
+            If System.IO.File.Exists(SystemFolder + "\GRID32.ocx") = False Then
+                My.Computer.FileSystem.WriteAllBytes(SystemFolder + "\GRID32.ocx", My.Resources.GRID32, False)
             End If
             ProgressBar.PerformStep()
 
-            If System.IO.File.Exists(FileWriter + "\MFC40.dll") = False Then
-                My.Computer.FileSystem.WriteAllBytes(FileWriter + "\MFC40.dll", My.Resources.MFC40, False)
+            If System.IO.File.Exists(SystemFolder + "\MFC40.dll") = False Then
+                My.Computer.FileSystem.WriteAllBytes(SystemFolder + "\MFC40.dll", My.Resources.MFC40, False)
             End If
             ProgressBar.PerformStep()
 
-            If System.IO.File.Exists(FileWriter + "\MFCANS32.dll") = False Then
-                My.Computer.FileSystem.WriteAllBytes(FileWriter + "\MFCANS32.dll", My.Resources.MFCANS32, False)
+            If System.IO.File.Exists(SystemFolder + "\MFCANS32.dll") = False Then
+                My.Computer.FileSystem.WriteAllBytes(SystemFolder + "\MFCANS32.dll", My.Resources.MFCANS32, False)
             End If
             ProgressBar.PerformStep()
 
-            If System.IO.File.Exists(FileWriter + "\MSADODC.ocx") = False Then
-                My.Computer.FileSystem.WriteAllBytes(FileWriter + "\MSADODC.ocx", My.Resources.MSADODC, False)
+            If System.IO.File.Exists(SystemFolder + "\MSADODC.ocx") = False Then
+                My.Computer.FileSystem.WriteAllBytes(SystemFolder + "\MSADODC.ocx", My.Resources.MSADODC, False)
             End If
             ProgressBar.PerformStep()
 
-            If System.IO.File.Exists(FileWriter + "\mscomctl.ocx") = False Then
-                My.Computer.FileSystem.WriteAllBytes(FileWriter + "\mscomctl.ocx", My.Resources.mscomctl, False)
+            If System.IO.File.Exists(SystemFolder + "\mscomctl.ocx") = False Then
+                My.Computer.FileSystem.WriteAllBytes(SystemFolder + "\mscomctl.ocx", My.Resources.mscomctl, False)
             End If
             ProgressBar.PerformStep()
 
-            If System.IO.File.Exists(FileWriter + "\MSDATGRD.ocx") = False Then
-                My.Computer.FileSystem.WriteAllBytes(FileWriter + "\MSDATGRD.ocx", My.Resources.MSDATGRD, False)
+            If System.IO.File.Exists(SystemFolder + "\MSDATGRD.ocx") = False Then
+                My.Computer.FileSystem.WriteAllBytes(SystemFolder + "\MSDATGRD.ocx", My.Resources.MSDATGRD, False)
             End If
             ProgressBar.PerformStep()
 
-            If System.IO.File.Exists(FileWriter + "\MSDATLST.ocx") = False Then
-                My.Computer.FileSystem.WriteAllBytes(FileWriter + "\MSDATLST.ocx", My.Resources.MSDATLST, False)
+            If System.IO.File.Exists(SystemFolder + "\MSDATLST.ocx") = False Then
+                My.Computer.FileSystem.WriteAllBytes(SystemFolder + "\MSDATLST.ocx", My.Resources.MSDATLST, False)
             End If
             ProgressBar.PerformStep()
 
-            If System.IO.File.Exists(FileWriter + "\MSJET35.dll") = False Then
-                My.Computer.FileSystem.WriteAllBytes(FileWriter + "\MSJET35.dll", My.Resources.MSJET35, False)
+            If System.IO.File.Exists(SystemFolder + "\MSJET35.dll") = False Then
+                My.Computer.FileSystem.WriteAllBytes(SystemFolder + "\MSJET35.dll", My.Resources.MSJET35, False)
             End If
             ProgressBar.PerformStep()
 
-            If System.IO.File.Exists(FileWriter + "\msjet40.dll") = False Then
-                My.Computer.FileSystem.WriteAllBytes(FileWriter + "\msjet40.dll", My.Resources.msjet40, False)
+            If System.IO.File.Exists(SystemFolder + "\msjet40.dll") = False Then
+                My.Computer.FileSystem.WriteAllBytes(SystemFolder + "\msjet40.dll", My.Resources.msjet40, False)
             End If
             ProgressBar.PerformStep()
 
-            If System.IO.File.Exists(FileWriter + "\msjint35.dll") = False Then
-                My.Computer.FileSystem.WriteAllBytes(FileWriter + "\msjint35.dll", My.Resources.msjint35, False)
+            If System.IO.File.Exists(SystemFolder + "\msjint35.dll") = False Then
+                My.Computer.FileSystem.WriteAllBytes(SystemFolder + "\msjint35.dll", My.Resources.msjint35, False)
             End If
             ProgressBar.PerformStep()
 
-            If System.IO.File.Exists(FileWriter + "\msjter35.dll") = False Then
-                My.Computer.FileSystem.WriteAllBytes(FileWriter + "\msjter35.dll", My.Resources.msjter35, False)
+            If System.IO.File.Exists(SystemFolder + "\msjter35.dll") = False Then
+                My.Computer.FileSystem.WriteAllBytes(SystemFolder + "\msjter35.dll", My.Resources.msjter35, False)
             End If
             ProgressBar.PerformStep()
 
-            If System.IO.File.Exists(FileWriter + "\msrd2x35.dll") = False Then
-                My.Computer.FileSystem.WriteAllBytes(FileWriter + "\msrd2x35.dll", My.Resources.msrd2x35, False)
+            If System.IO.File.Exists(SystemFolder + "\msrd2x35.dll") = False Then
+                My.Computer.FileSystem.WriteAllBytes(SystemFolder + "\msrd2x35.dll", My.Resources.msrd2x35, False)
             End If
             ProgressBar.PerformStep()
 
-            If System.IO.File.Exists(FileWriter + "\msrd2x40.dll") = False Then
-                My.Computer.FileSystem.WriteAllBytes(FileWriter + "\msrd2x40.dll", My.Resources.msrd2x40, False)
+            If System.IO.File.Exists(SystemFolder + "\msrd2x40.dll") = False Then
+                My.Computer.FileSystem.WriteAllBytes(SystemFolder + "\msrd2x40.dll", My.Resources.msrd2x40, False)
             End If
             ProgressBar.PerformStep()
 
-            If System.IO.File.Exists(FileWriter + "\msrd3x40.dll") = False Then
-                My.Computer.FileSystem.WriteAllBytes(FileWriter + "\msrd3x40.dll", My.Resources.msrd3x40, False)
+            If System.IO.File.Exists(SystemFolder + "\msrd3x40.dll") = False Then
+                My.Computer.FileSystem.WriteAllBytes(SystemFolder + "\msrd3x40.dll", My.Resources.msrd3x40, False)
             End If
             ProgressBar.PerformStep()
 
-            If System.IO.File.Exists(FileWriter + "\MSRDO20.dll") = False Then
-                My.Computer.FileSystem.WriteAllBytes(FileWriter + "\MSRDO20.dll", My.Resources.MSRDO20, False)
+            If System.IO.File.Exists(SystemFolder + "\MSRDO20.dll") = False Then
+                My.Computer.FileSystem.WriteAllBytes(SystemFolder + "\MSRDO20.dll", My.Resources.MSRDO20, False)
             End If
             ProgressBar.PerformStep()
 
-            If System.IO.File.Exists(FileWriter + "\MSREPL35.dll") = False Then
-                My.Computer.FileSystem.WriteAllBytes(FileWriter + "\MSREPL35.dll", My.Resources.MSREPL35, False)
+            If System.IO.File.Exists(SystemFolder + "\MSREPL35.dll") = False Then
+                My.Computer.FileSystem.WriteAllBytes(SystemFolder + "\MSREPL35.dll", My.Resources.MSREPL35, False)
             End If
             ProgressBar.PerformStep()
 
-            If System.IO.File.Exists(FileWriter + "\msrepl40.dll") = False Then
-                My.Computer.FileSystem.WriteAllBytes(FileWriter + "\msrepl40.dll", My.Resources.msrepl40, False)
+            If System.IO.File.Exists(SystemFolder + "\msrepl40.dll") = False Then
+                My.Computer.FileSystem.WriteAllBytes(SystemFolder + "\msrepl40.dll", My.Resources.msrepl40, False)
             End If
             ProgressBar.PerformStep()
 
-            If System.IO.File.Exists(FileWriter + "\MSSTDFMT.dll") = False Then
-                My.Computer.FileSystem.WriteAllBytes(FileWriter + "\MSSTDFMT.dll", My.Resources.MSSTDFMT, False)
+            If System.IO.File.Exists(SystemFolder + "\MSSTDFMT.dll") = False Then
+                My.Computer.FileSystem.WriteAllBytes(SystemFolder + "\MSSTDFMT.dll", My.Resources.MSSTDFMT, False)
             End If
             ProgressBar.PerformStep()
 
-            If System.IO.File.Exists(FileWriter + "\MSVBVM60.dll") = False Then
-                My.Computer.FileSystem.WriteAllBytes(FileWriter + "\MSVBVM60.dll", My.Resources.MSVBVM60, False)
+            If System.IO.File.Exists(SystemFolder + "\MSVBVM60.dll") = False Then
+                My.Computer.FileSystem.WriteAllBytes(SystemFolder + "\MSVBVM60.dll", My.Resources.MSVBVM60, False)
             End If
             ProgressBar.PerformStep()
 
-            If System.IO.File.Exists(FileWriter + "\mswdat10.dll") = False Then
-                My.Computer.FileSystem.WriteAllBytes(FileWriter + "\mswdat10.dll", My.Resources.mswdat10, False)
+            If System.IO.File.Exists(SystemFolder + "\mswdat10.dll") = False Then
+                My.Computer.FileSystem.WriteAllBytes(SystemFolder + "\mswdat10.dll", My.Resources.mswdat10, False)
             End If
             ProgressBar.PerformStep()
 
-            If System.IO.File.Exists(FileWriter + "\mswstr10.dll") = False Then
-                My.Computer.FileSystem.WriteAllBytes(FileWriter + "\mswstr10.dll", My.Resources.mswstr10, False)
+            If System.IO.File.Exists(SystemFolder + "\mswstr10.dll") = False Then
+                My.Computer.FileSystem.WriteAllBytes(SystemFolder + "\mswstr10.dll", My.Resources.mswstr10, False)
             End If
             ProgressBar.PerformStep()
 
 
-            If System.IO.File.Exists(FileWriter + "\OC30.dll") = False Then
-                My.Computer.FileSystem.WriteAllBytes(FileWriter + "\OC30.dll", My.Resources.OC30, False)
+            If System.IO.File.Exists(SystemFolder + "\OC30.dll") = False Then
+                My.Computer.FileSystem.WriteAllBytes(SystemFolder + "\OC30.dll", My.Resources.OC30, False)
             End If
             ProgressBar.PerformStep()
 
-            If System.IO.File.Exists(FileWriter + "\OLEAUT32.dll") = False Then
-                My.Computer.FileSystem.WriteAllBytes(FileWriter + "\OLEAUT32.dll", My.Resources.oleaut32, False)
+            If System.IO.File.Exists(SystemFolder + "\OLEAUT32.dll") = False Then
+                My.Computer.FileSystem.WriteAllBytes(SystemFolder + "\OLEAUT32.dll", My.Resources.oleaut32, False)
             End If
             ProgressBar.PerformStep()
 
-            If System.IO.File.Exists(FileWriter + "\OLEPRO32.dll") = False Then
-                My.Computer.FileSystem.WriteAllBytes(FileWriter + "\OLEPRO32.dll", My.Resources.OLEPRO32, False)
+            If System.IO.File.Exists(SystemFolder + "\OLEPRO32.dll") = False Then
+                My.Computer.FileSystem.WriteAllBytes(SystemFolder + "\OLEPRO32.dll", My.Resources.OLEPRO32, False)
             End If
             ProgressBar.PerformStep()
 
-            If System.IO.File.Exists(FileWriter + "\POLY32A.dll") = False Then
-                My.Computer.FileSystem.WriteAllBytes(FileWriter + "\POLY32A.dll", My.Resources.POLY32A, False)
+            If System.IO.File.Exists(SystemFolder + "\POLY32A.dll") = False Then
+                My.Computer.FileSystem.WriteAllBytes(SystemFolder + "\POLY32A.dll", My.Resources.POLY32A, False)
             End If
             ProgressBar.PerformStep()
 
-            If System.IO.File.Exists(FileWriter + "\RDOCURS.dll") = False Then
-                My.Computer.FileSystem.WriteAllBytes(FileWriter + "\RDOCURS.dll", My.Resources.RDOCURS, False)
+            If System.IO.File.Exists(SystemFolder + "\RDOCURS.dll") = False Then
+                My.Computer.FileSystem.WriteAllBytes(SystemFolder + "\RDOCURS.dll", My.Resources.RDOCURS, False)
             End If
             ProgressBar.PerformStep()
 
-            If System.IO.File.Exists(FileWriter + "\Resrad32.dll") = False Then
-                My.Computer.FileSystem.WriteAllBytes(FileWriter + "\Resrad32.dll", My.Resources.Resrad32, False)
+            If System.IO.File.Exists(SystemFolder + "\Resrad32.dll") = False Then
+                My.Computer.FileSystem.WriteAllBytes(SystemFolder + "\Resrad32.dll", My.Resources.Resrad32, False)
             End If
             ProgressBar.PerformStep()
 
-            If System.IO.File.Exists(FileWriter + "\STDOLE2.tlb") = False Then
-                My.Computer.FileSystem.WriteAllBytes(FileWriter + "\STDOLE2.tlb", My.Resources.STDOLE2, False)
+            If System.IO.File.Exists(SystemFolder + "\STDOLE2.tlb") = False Then
+                My.Computer.FileSystem.WriteAllBytes(SystemFolder + "\STDOLE2.tlb", My.Resources.STDOLE2, False)
             End If
             ProgressBar.PerformStep()
 
-            If System.IO.File.Exists(FileWriter + "\Tabctl32.ocx") = False Then
-                My.Computer.FileSystem.WriteAllBytes(FileWriter + "\Tabctl32.ocx", My.Resources.Tabctl32, False)
+            If System.IO.File.Exists(SystemFolder + "\Tabctl32.ocx") = False Then
+                My.Computer.FileSystem.WriteAllBytes(SystemFolder + "\Tabctl32.ocx", My.Resources.Tabctl32, False)
             End If
             ProgressBar.PerformStep()
 
-            If System.IO.File.Exists(FileWriter + "\threed32.ocx") = False Then
-                My.Computer.FileSystem.WriteAllBytes(FileWriter + "\threed32.ocx", My.Resources.threed32, False)
+            If System.IO.File.Exists(SystemFolder + "\threed32.ocx") = False Then
+                My.Computer.FileSystem.WriteAllBytes(SystemFolder + "\threed32.ocx", My.Resources.threed32, False)
             End If
             ProgressBar.PerformStep()
 
-            If System.IO.File.Exists(FileWriter + "\VB5DB.dll") = False Then
-                My.Computer.FileSystem.WriteAllBytes(FileWriter + "\VB5DB.dll", My.Resources.VB5DB, False)
+            If System.IO.File.Exists(SystemFolder + "\VB5DB.dll") = False Then
+                My.Computer.FileSystem.WriteAllBytes(SystemFolder + "\VB5DB.dll", My.Resources.VB5DB, False)
             End If
             ProgressBar.PerformStep()
 
-            If System.IO.File.Exists(FileWriter + "\VB6STKIT.dll") = False Then
-                My.Computer.FileSystem.WriteAllBytes(FileWriter + "\VB6STKIT.dll", My.Resources.VB6STKIT, False)
+            If System.IO.File.Exists(SystemFolder + "\VB6STKIT.dll") = False Then
+                My.Computer.FileSystem.WriteAllBytes(SystemFolder + "\VB6STKIT.dll", My.Resources.VB6STKIT, False)
             End If
             ProgressBar.PerformStep()
 
-            If System.IO.File.Exists(FileWriter + "\VBAJET32.dll") = False Then
-                My.Computer.FileSystem.WriteAllBytes(FileWriter + "\VBAJET32.dll", My.Resources.VBAJET32, False)
+            If System.IO.File.Exists(SystemFolder + "\VBAJET32.dll") = False Then
+                My.Computer.FileSystem.WriteAllBytes(SystemFolder + "\VBAJET32.dll", My.Resources.VBAJET32, False)
             End If
             ProgressBar.PerformStep()
 
-            If System.IO.File.Exists(FileWriter + "\Vcfi32.ocx") = False Then
-                My.Computer.FileSystem.WriteAllBytes(FileWriter + "\Vcfi32.ocx", My.Resources.Vcfi32, False)
+            If System.IO.File.Exists(SystemFolder + "\Vcfi32.ocx") = False Then
+                My.Computer.FileSystem.WriteAllBytes(SystemFolder + "\Vcfi32.ocx", My.Resources.Vcfi32, False)
             End If
             ProgressBar.PerformStep()
 
-            If System.IO.File.Exists(FileWriter + "\Vcfidl32.dll") = False Then
-                My.Computer.FileSystem.WriteAllBytes(FileWriter + "\Vcfidl32.dll", My.Resources.Vcfidl32, False)
+            If System.IO.File.Exists(SystemFolder + "\Vcfidl32.dll") = False Then
+                My.Computer.FileSystem.WriteAllBytes(SystemFolder + "\Vcfidl32.dll", My.Resources.Vcfidl32, False)
             End If
             ProgressBar.PerformStep()
 
