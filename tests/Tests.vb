@@ -1,6 +1,6 @@
 ''' <summary>
-''' One test a job of shared/JOBS.md, and the error paths that they rest on. Each runs in a fresh
-''' working folder, where the wizard writes each file under its whole Windows path as its name.
+''' One test for each thing the wizard does, and the error paths that they rest on. Each runs in a
+''' fresh working folder, where the wizard writes each file under its whole Windows path as its name.
 ''' </summary>
 Module Tests
     Const ProgramFolder = "C:\RESRAD_Family\OFFSITE\3.1"
